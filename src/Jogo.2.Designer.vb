@@ -1,0 +1,62 @@
+Partial Class Jogo
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents A1 As System.Windows.Forms.Button
+    Friend WithEvents A2 As System.Windows.Forms.Button
+    Friend WithEvents A3 As System.Windows.Forms.Button
+    Friend WithEvents A4 As System.Windows.Forms.Button
+    Friend WithEvents B4 As System.Windows.Forms.Button
+    Friend WithEvents B3 As System.Windows.Forms.Button
+    Friend WithEvents B2 As System.Windows.Forms.Button
+    Friend WithEvents B1 As System.Windows.Forms.Button
+    Friend WithEvents D4 As System.Windows.Forms.Button
+    Friend WithEvents D3 As System.Windows.Forms.Button
+    Friend WithEvents D2 As System.Windows.Forms.Button
+    Friend WithEvents D1 As System.Windows.Forms.Button
+    Friend WithEvents C4 As System.Windows.Forms.Button
+    Friend WithEvents C3 As System.Windows.Forms.Button
+    Friend WithEvents C2 As System.Windows.Forms.Button
+    Friend WithEvents C1 As System.Windows.Forms.Button
+    Friend WithEvents E4 As System.Windows.Forms.Button
+    Friend WithEvents E3 As System.Windows.Forms.Button
+    Friend WithEvents E2 As System.Windows.Forms.Button
+    Friend WithEvents E1 As System.Windows.Forms.Button
+    Friend WithEvents J4 As System.Windows.Forms.Button
+    Friend WithEvents J3 As System.Windows.Forms.Button
+    Friend WithEvents J2 As System.Windows.Forms.Button
+    Friend WithEvents J1 As System.Windows.Forms.Button
+    Friend WithEvents I4 As System.Windows.Forms.Button
+    Friend WithEvents I3 As System.Windows.Forms.Button
+    Friend WithEvents I2 As System.Windows.Forms.Button
+    Friend WithEvents I1 As System.Windows.Forms.Button
+    Friend WithEvents H4 As System.Windows.Forms.Button
+    Friend WithEvents H3 As System.Windows.Forms.Button
+    Friend WithEvents H2 As System.Windows.Forms.Button
+    Friend WithEvents H1 As System.Windows.Forms.Button
+    Friend WithEvents G4 As System.Windows.Forms.Button
+    Friend WithEvents G3 As System.Windows.Forms.Button
+    Friend WithEvents G2 As System.Windows.Forms.Button
+    Friend WithEvents G1 As System.Windows.Forms.Button
+    Friend WithEvents F4 As System.Windows.Forms.Button
+    Friend WithEvents F3 As System.Windows.Forms.Button
+    Friend WithEvents F2 As System.Windows.Forms.Button
+    Friend WithEvents F1 As System.Windows.Forms.Button
+    Friend WithEvents Resolve1 As System.Windows.Forms.Button
+    Friend WithEvents Resolve2 As System.Windows.Forms.Button
+    Friend WithEvents Resolve3 As System.Windows.Forms.Button
+    Friend WithEvents Resolve4 As System.Windows.Forms.Button
+    Friend WithEvents Resolve5 As System.Windows.Forms.Button
+    Friend WithEvents Resolve6 As System.Windows.Forms.Button
+    Friend WithEvents Resolve7 As System.Windows.Forms.Button
+    Friend WithEvents Resolve8 As System.Windows.Forms.Button
+    Friend WithEvents Resolve9 As System.Windows.Forms.Button
+    Friend WithEvents Resolve10 As System.Windows.Forms.Button
+    Friend WithEvents CA As System.Windows.Forms.Label
+    Friend WithEvents AA As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents AB As System.Windows.Forms.Label
+    Friend WithEvents CB As System.Windows.Forms.Label
+    Friend WithEvents AD As System.Windows.Forms.Label
+
+End Class
