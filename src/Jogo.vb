@@ -58,11 +58,6 @@ Partial Public Class Jogo
     ''' together can share a time-based seed and repeat the same sequence.
     ''' </summary>
     Dim Aleatorio As New Random 'Gera número aleatório
-    Dim arqnometempo As String
-    Dim arqtempotent As String
-    Dim arqtempotempo As String
-    Dim arqtenttent As String
-    Dim arqtenttempo As String
 
     Private palavraoculta, ChriseTaltavo As String
 
