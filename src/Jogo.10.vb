@@ -571,14 +571,15 @@ Partial Public Class Jogo
 
     Private Sub Oculto(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         ' KeyDown also fires for modifier keys such as Ctrl and Alt. Their codes are never part of
-        ' RECORDES, so pressing one resets this buffer.
-        palavraoculta = (palavraoculta & Chr(e.KeyValue))
+        ' RECORDES, so pressing one resets this buffer. KeyCode is the key alone; under Mono,
+        ' KeyValue also carries the modifier bits, and Chr throws on such a value.
+        palavraoculta = (palavraoculta & Chr(e.KeyCode))
         ' Any buffer that is not a prefix of RECORDES is started over. It keeps the last key only
         ' when that key could begin a new match.
         If palavraoculta <> "R" And palavraoculta <> "RE" And palavraoculta <> "REC" And palavraoculta <> "RECO" And palavraoculta <> "RECOR" And palavraoculta <> "RECORD" And palavraoculta <> "RECORDE" And palavraoculta <> "RECORDES" Then
-            If Chr(e.KeyValue) = "R" Then
+            If Chr(e.KeyCode) = "R" Then
                 palavraoculta = "R"
-            ElseIf Chr(e.KeyValue) = "E" And Mid(palavraoculta, 5, 1) = "R" Then
+            ElseIf Chr(e.KeyCode) = "E" And Mid(palavraoculta, 5, 1) = "R" Then
                 palavraoculta = "RE"
             Else
                 palavraoculta = ""
@@ -600,12 +601,12 @@ Partial Public Class Jogo
         ' Only keys pressed while both Ctrl and Alt are held feed this buffer. Other keys neither
         ' add to it nor reset it.
         If e.Alt And e.Control Then
-            ChriseTaltavo = (ChriseTaltavo & Chr(e.KeyValue))
+            ChriseTaltavo = (ChriseTaltavo & Chr(e.KeyCode))
             ' Same prefix check as above, restarting only on T. Pressing Alt while Ctrl is held
             ' adds Alt's own code first and clears the buffer, so the count begins with the next
             ' letter.
             If ChriseTaltavo <> "T" And ChriseTaltavo <> "TW" And ChriseTaltavo <> "TWE" And ChriseTaltavo <> "TWEL" And ChriseTaltavo <> "TWELV" And ChriseTaltavo <> "TWELVE" Then
-                If Chr(e.KeyValue) = "T" Then
+                If Chr(e.KeyCode) = "T" Then
                     ChriseTaltavo = "T"
                 Else
                     ChriseTaltavo = ""
