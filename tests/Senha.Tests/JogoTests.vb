@@ -50,7 +50,7 @@ Public Class JogoTests
     Public Sub TentarOnARowWithAnEmptySlotAsksForTheColour()
         Dim texto As String = Nothing
         Jogo.A1.PerformClick()
-        Assert.AreEqual(1, Responde(Sub() Jogo.Resolve1.PerformClick(),
+        CollectionAssert.AreEqual({"MessageBoxForm"}, Responde(Sub() Jogo.Resolve1.PerformClick(),
                                     Sub(f)
                                         texto = TextoDaCaixa(f)
                                         f.DialogResult = DialogResult.OK
@@ -70,7 +70,7 @@ Public Class JogoTests
         Next
         Dim titulo As String = Nothing
         Dim mostradas As Color() = Nothing
-        Assert.AreEqual(1, Responde(Sub() Tenta("J"c, Errado()),
+        CollectionAssert.AreEqual({"Msg"}, Responde(Sub() Tenta("J"c, Errado()),
                                     Sub(f)
                                         Dim m = DirectCast(f, Msg)
                                         titulo = m.M1.Text
@@ -100,12 +100,12 @@ Public Class JogoTests
         Jogo.A1.PerformClick()
         Tique(3)
         Dim novo = Function(resposta As DialogResult) Responde(Sub() Jogo.Novo.PerformClick(), Sub(f) f.DialogResult = resposta)
-        Assert.AreEqual(1, novo(DialogResult.No))
+        CollectionAssert.AreEqual({"MessageBoxForm"}, novo(DialogResult.No))
         Assert.AreEqual(Color.Red, Jogo.A1.BackColor)
         Assert.AreEqual("00:03", Relogio())
 
         Codigo = {0, 0, 0, 0}
-        Assert.AreEqual(1, novo(DialogResult.Yes))
+        CollectionAssert.AreEqual({"MessageBoxForm"}, novo(DialogResult.Yes))
         Assert.AreEqual(Color.Transparent, Jogo.A1.BackColor)
         Assert.AreEqual("00:00", Relogio())
         Assert.IsTrue(Array.TrueForAll(Codigo, Function(c) c >= 1 And c <= 8))
@@ -114,7 +114,7 @@ Public Class JogoTests
             Tenta(l, Errado())
         Next
         Responde(Sub() Tenta("J"c, Errado()), Sub(f) f.Close())
-        Assert.AreEqual(0, Responde(Sub() Jogo.Novo.PerformClick()))
+        CollectionAssert.IsEmpty(Responde(Sub() Jogo.Novo.PerformClick()))
         Assert.AreEqual(Color.Transparent, Jogo.J1.BackColor)
         Assert.IsTrue(Jogo.A1.Enabled And Jogo.Resolve1.Visible And Not Jogo.Resolve10.Visible)
     End Sub

@@ -32,7 +32,7 @@ Public MustInherit Class Partida
         Directory.Delete(pasta, True)
     End Sub
 
-    Private Shared ReadOnly Property Forms As Global.Senha.My.MyProject.MyForms
+    Friend Shared ReadOnly Property Forms As Global.Senha.My.MyProject.MyForms
         Get
             Return Global.Senha.My.MyProject.Forms
         End Get
@@ -134,9 +134,9 @@ Public MustInherit Class Partida
 
     ''' <summary>
     ''' Runs the action and answers, in order, each modal window that it opens; a window beyond
-    ''' the answers given is closed. Returns how many opened.
+    ''' the answers given is closed. Returns the kinds of window that opened, in order.
     ''' </summary>
-    Protected Shared Function Responde(acao As Action, ParamArray respostas As Action(Of Form)()) As Integer
+    Protected Shared Function Responde(acao As Action, ParamArray respostas As Action(Of Form)()) As String()
         Dim vistas As New List(Of Form)
         Using relogio As New Timer With {.Interval = 20}
             AddHandler relogio.Tick,
@@ -149,7 +149,7 @@ Public MustInherit Class Partida
             relogio.Start()
             acao()
         End Using
-        Return vistas.Count
+        Return vistas.ConvertAll(Function(f) f.GetType().Name).ToArray()
     End Function
 
     ''' <summary>The text of a message box (Mono draws it, so it is read from its field).</summary>
