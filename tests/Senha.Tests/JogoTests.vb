@@ -102,7 +102,7 @@ Public Class JogoTests
         Dim novo = Function(resposta As DialogResult) Responde(Sub() Jogo.Novo.PerformClick(), Sub(f) f.DialogResult = resposta)
         CollectionAssert.AreEqual({"MessageBoxForm"}, novo(DialogResult.No))
         Assert.AreEqual(Color.Red, Jogo.A1.BackColor)
-        Assert.AreEqual("00:03", Relogio())
+        Assert.IsTrue(Jogo.Resolve1.Visible)
 
         Codigo = {0, 0, 0, 0}
         CollectionAssert.AreEqual({"MessageBoxForm"}, novo(DialogResult.Yes))
