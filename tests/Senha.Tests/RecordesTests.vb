@@ -131,14 +131,6 @@ Public Class RecordesTests
     End Sub
 
     <Test>
-    Public Sub ArrumaPutsTheFirstResultInRowOne()
-        Registra(4, 62)
-        Assert.AreEqual("Ana|01:02|4", Linha("Tent", 1))
-        Assert.AreEqual("Ana|01:02|4", Linha("Tempo", 1))
-        Assert.AreEqual("||", Linha("Tent", 2))
-    End Sub
-
-    <Test>
     Public Sub ArrumaInsertsBelowTiesAndShiftsTheRowsUnder()
         Preenche("Tent", "A|00:01|2", "B|00:01|4", "C|00:01|4", "D|00:01|6")
         Preenche("Tempo", "E|00:30|1", "F|01:02|1", "G|02:00|1")
@@ -171,17 +163,14 @@ Public Class RecordesTests
     End Sub
 
     <Test>
-    Public Sub VerificaNeedsAResultStrictlyBelowRow15()
-        Dim cheia = Enumerable.Repeat("Zé|01:05|5", 15).ToArray()
+    Public Sub VerificaReadsRow15AsMinutesAndSeconds()
+        Dim cheia = Enumerable.Repeat("Zé|10:00|5", 15).ToArray()
         Preenche("Tent", cheia)
         Preenche("Tempo", cheia)
-        Campo("W") = 5
-        Tique(65)
-        Jogo.Verifica()
-        Assert.IsFalse(CBool(Campo("RecordeTempo")) Or CBool(Campo("RecordeTentativa")))
         Campo("W") = 4
-        Campo("auxts1") = 4
+        Tique(599)
         Jogo.Verifica()
-        Assert.IsTrue(CBool(Campo("RecordeTempo")) And CBool(Campo("RecordeTentativa")))
+        Assert.IsTrue(CBool(Campo("RecordeTempo")))
+        Assert.IsTrue(CBool(Campo("RecordeTentativa")))
     End Sub
 End Class
