@@ -579,7 +579,7 @@ Partial Public Class Jogo
         If palavraoculta <> "R" And palavraoculta <> "RE" And palavraoculta <> "REC" And palavraoculta <> "RECO" And palavraoculta <> "RECOR" And palavraoculta <> "RECORD" And palavraoculta <> "RECORDE" And palavraoculta <> "RECORDES" Then
             If Chr(e.KeyCode) = "R" Then
                 palavraoculta = "R"
-            ElseIf Chr(e.KeyCode) = "E" And Mid(palavraoculta, 5, 1) = "R" Then
+            ElseIf Strings.Right(palavraoculta, 2) = "RE" Then
                 palavraoculta = "RE"
             Else
                 palavraoculta = ""

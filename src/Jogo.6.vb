@@ -7,8 +7,8 @@ Partial Public Class Jogo
     Private Sub Jogo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Exists returns a Boolean, and comparing it with 0 turns False into 0, so the folder is
         ' created only when it is missing.
-        If System.IO.Directory.Exists("C:\Documents and Settings\All Users\Documents\Senha") = 0 Then
-            My.Computer.FileSystem.CreateDirectory("C:\Documents and Settings\All Users\Documents\Senha")
+        If System.IO.Directory.Exists("C:\Users\Public\Documents\Senha") = 0 Then
+            My.Computer.FileSystem.CreateDirectory("C:\Users\Public\Documents\Senha")
         End If
         arqnometent = "C:\Users\Public\Documents\Senha\recnometent.txt"
         arqnometempo = "C:\Users\Public\Documents\Senha\recnometempo.txt"

@@ -33,6 +33,11 @@ Public Class RecordesTests
         Assert.IsTrue(joia)
     End Sub
 
+    ''' <summary>n empty quoted name fields, each after its "|".</summary>
+    Private Shared Function Vazios(n As Integer) As String
+        Return String.Concat(Enumerable.Repeat("|""""", n))
+    End Function
+
     <Test>
     Public Sub ARecordTakesTheNameAndIsWrittenToTheFiles()
         Preenche("Tent", "Bia|00:10|2", "Caio|00:20|5")
@@ -55,9 +60,9 @@ Public Class RecordesTests
         Assert.AreEqual("Ana|" & tempo & "|3", Linha("Tent", 2))
         Assert.AreEqual("Caio|00:20|5", Linha("Tent", 3))
         Assert.AreEqual("Ana|" & tempo & "|3", Linha("Tempo", 1))
-        Assert.AreEqual("Bia|Ana|Caio||||||||||||", File.ReadAllText(Arquivos(0)))
+        Assert.AreEqual("""Bia""|""Ana""|""Caio""" & Vazios(12), File.ReadAllText(Arquivos(0)))
         Assert.AreEqual("2|3|5||||||||||||", File.ReadAllText(Arquivos(4)))
-        StringAssert.StartsWith("Ana||", File.ReadAllText(Arquivos(1)))
+        StringAssert.StartsWith("""Ana""|""""|", File.ReadAllText(Arquivos(1)))
     End Sub
 
     <Test>
@@ -95,30 +100,32 @@ Public Class RecordesTests
         Recordes.Show()
         CollectionAssert.AreEqual({"MessageBoxForm"}, apaga(Recordes.RedRecTent, DialogResult.No))
         Assert.AreEqual("Bia|00:10|2", Linha("Tent", 1))
-        StringAssert.StartsWith("Bia|", File.ReadAllText(Arquivos(0)))
+        StringAssert.StartsWith("""Bia""|", File.ReadAllText(Arquivos(0)))
 
         apaga(Recordes.RedRecTent, DialogResult.Yes)
         Assert.AreEqual("||", Linha("Tent", 1))
         Assert.AreEqual("Caio|00:05|4", Linha("Tempo", 1))
-        Assert.AreEqual(New String("|"c, 14), File.ReadAllText(Arquivos(0)))
-        StringAssert.StartsWith("Caio|", File.ReadAllText(Arquivos(1)))
+        Assert.AreEqual("""""" & Vazios(14), File.ReadAllText(Arquivos(0)))
+        StringAssert.StartsWith("""Caio""|", File.ReadAllText(Arquivos(1)))
 
         apaga(Recordes.RedRecTempo, DialogResult.Yes)
         Assert.AreEqual("||", Linha("Tempo", 1))
-        Assert.AreEqual(New String("|"c, 14), File.ReadAllText(Arquivos(1)))
+        Assert.AreEqual("""""" & Vazios(14), File.ReadAllText(Arquivos(1)))
     End Sub
 
     <Test>
     Public Sub WhatEscreveWritesLeReadsBackOnTheNextStart()
         Preenche("Tent", "Ana|12:34|7", "Bia|00:05|9")
         Preenche("Tempo", "Caio|00:59|10")
+        Recordes.NTempo2.Text = "Zé ""Ás"" | Lu"
         Jogo.Escreve()
         Reinicia()
         Assert.AreEqual("Ana|12:34|7", Linha("Tent", 1))
         Assert.AreEqual("Bia|00:05|9", Linha("Tent", 2))
         Assert.AreEqual("||", Linha("Tent", 3))
         Assert.AreEqual("Caio|00:59|10", Linha("Tempo", 1))
-        Assert.AreEqual("||", Linha("Tempo", 2))
+        Assert.AreEqual("Zé ""Ás"" | Lu", Recordes.NTempo2.Text)
+        Assert.AreEqual("||", Linha("Tempo", 3))
     End Sub
 
     ''' <summary>Ends a round as Termino does: W tries, the clock at segundos, Verifica then Arruma.</summary>
