@@ -1,4 +1,3 @@
-Imports s = System.IO.File
 Partial Public Class Jogo
     Inherits System.Windows.Forms.Form
 
@@ -27,20 +26,20 @@ Partial Public Class Jogo
         ' Deleting first turns the appends below into a full overwrite. File.Delete does nothing
         ' when the file is absent, but it throws if the path is empty or its folder does not
         ' exist.
-        s.Delete(arqnometent)
-        s.Delete(arqnometempo)
-        s.Delete(arqtempotent)
-        s.Delete(arqtempotempo)
-        s.Delete(arqtenttent)
-        s.Delete(arqtenttempo)
+        System.IO.File.Delete(arqnometent)
+        System.IO.File.Delete(arqnometempo)
+        System.IO.File.Delete(arqtempotent)
+        System.IO.File.Delete(arqtempotempo)
+        System.IO.File.Delete(arqtenttent)
+        System.IO.File.Delete(arqtenttempo)
         ' All six files are already deleted at this point. If a write throws, that file and every
         ' one after it stay missing. AppendAllText creates each file again before writing.
-        s.AppendAllText(arqnometent, nomerkent)
-        s.AppendAllText(arqnometempo, nomerktempo)
-        s.AppendAllText(arqtempotent, tempoent)
-        s.AppendAllText(arqtempotempo, tempotempo)
-        s.AppendAllText(arqtenttent, tenrkent)
-        s.AppendAllText(arqtenttempo, tentrktempo)
+        System.IO.File.AppendAllText(arqnometent, nomerkent)
+        System.IO.File.AppendAllText(arqnometempo, nomerktempo)
+        System.IO.File.AppendAllText(arqtempotent, tempoent)
+        System.IO.File.AppendAllText(arqtempotempo, tempotempo)
+        System.IO.File.AppendAllText(arqtenttent, tenrkent)
+        System.IO.File.AppendAllText(arqtenttempo, tentrktempo)
     End Sub
 
 End Class
