@@ -170,8 +170,8 @@ Partial Public Class Jogo
 
         ' Secret 1,2,3,4 and guess 2,1,3,3 give these counts. T3 is exact (auxA 1). T1 claims S2
         ' and T2 claims S1. T4 finds S3 already exact. So CB shows 3 and AB shows 1.
-        CB.Text = CStr(auxC)
-        AB.Text = CStr(auxA)
+        CB.Text = auxC
+        AB.Text = auxA
 
         aux1 = 0
         aux2 = 0
@@ -366,8 +366,8 @@ Partial Public Class Jogo
             End If
         End If
 
-        CC.Text = CStr(auxC)
-        AC.Text = CStr(auxA)
+        CC.Text = auxC
+        AC.Text = auxA
 
         aux1 = 0
         aux2 = 0
@@ -559,8 +559,8 @@ Partial Public Class Jogo
             End If
         End If
 
-        CD.Text = CStr(auxC)
-        AD.Text = CStr(auxA)
+        CD.Text = auxC
+        AD.Text = auxA
 
         aux1 = 0
         aux2 = 0

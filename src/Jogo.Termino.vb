@@ -35,7 +35,7 @@ Partial Public Class Jogo
         Else
             ' Reads the worst time as "MM?SS" from characters 1, 2, 4 and 5, skipping the
             ' separator, so "12:34" gives 754 on the same scale as TempoSeg.
-            TempoDecQuintoSeg = CInt((CDbl(Mid(Recordes.TTempo15.Text, 1, 1)) * 600) + (CDbl(Mid(Recordes.TTempo15.Text, 2, 1)) * 60) + (CDbl(Mid(Recordes.TTempo15.Text, 4, 1)) * 10) + CDbl(Mid(Recordes.TTempo15.Text, 5, 1)))
+            TempoDecQuintoSeg = (Mid(Recordes.TTempo15.Text, 1, 1) * 600) + (Mid(Recordes.TTempo15.Text, 2, 1) * 60) + (Mid(Recordes.TTempo15.Text, 4, 1) * 10) + Mid(Recordes.TTempo15.Text, 5, 1)
         End If
         ' Strict comparison, so tying the worst entry is not a record.
         If TempoSeg < TempoDecQuintoSeg Then
@@ -46,7 +46,7 @@ Partial Public Class Jogo
             ' With an empty slot, any guess count of 10 or fewer qualifies.
             Tent15 = 11
         Else
-            Tent15 = CInt(Recordes.NTTent15.Text)
+            Tent15 = Recordes.NTTent15.Text
         End If
         If W < Tent15 Then
             RecordeTentativa = True
